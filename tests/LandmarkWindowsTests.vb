@@ -3,12 +3,12 @@ Public Class LandmarkWindowsTests
     Private Shared Sub OnFormsThread(work As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Threading.Thread(Sub()
-                                     Try
-                                         work()
-                                     Catch ex As Exception
-                                         failure = ex
-                                     End Try
-                                 End Sub)
+                                               Try
+                                                   work()
+                                               Catch ex As Exception
+                                                   failure = ex
+                                               End Try
+                                           End Sub)
         thread.SetApartmentState(Threading.ApartmentState.STA)
         thread.Start()
         Assert.True(thread.Join(TimeSpan.FromSeconds(30)), "the windows' thread did not end")
